@@ -144,7 +144,7 @@ Partial Class firstlevel
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1904, 1041)
         Me.Controls.Add(Me.player)
         Me.Controls.Add(Me.Keygold)

@@ -939,7 +939,7 @@ Partial Class level2
         'Form2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1904, 1041)
         Me.Controls.Add(Me.truth36)
         Me.Controls.Add(Me.truth35)

@@ -102,7 +102,7 @@ Partial Class minigame
         'minigame
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1034, 317)
         Me.Controls.Add(Me.thetime)
         Me.Controls.Add(Me.scoree)

@@ -45,6 +45,23 @@ Public Class Level2Tests
     End Sub
 
     <Fact>
+    Sub TruthLabelsInLevels2And3CoverTheWholeThicknessOfEachWallTheyCross()
+        Play(Sub()
+                 For Each level As Form In {Forms.level2, Forms.level3}
+                     level.Show()
+                     Dim labels = level.Controls.OfType(Of Label)()
+                     For Each truth In labels.Where(Function(label) label.Name.StartsWith("truth"))
+                         For Each wall In labels.Where(Function(label) label.Name Like "[hv]wall*" AndAlso label.Bounds.IntersectsWith(truth.Bounds))
+                             Dim cross = Rectangle.Intersect(truth.Bounds, wall.Bounds)
+                             Dim covered = If(wall.Width > wall.Height, cross.Height = wall.Height, cross.Width = wall.Width)
+                             Assert.True(covered, $"{level.Name}: {truth.Name} {truth.Bounds} falls short of {wall.Name} {wall.Bounds}")
+                         Next
+                     Next
+                 Next
+             End Sub)
+    End Sub
+
+    <Fact>
     Sub ClockCountsSecondsUntilTheFinalKeyAndScoreTimeCountsOn()
         Play(Sub()
                  Dim level = ToLevel2()
