@@ -45,12 +45,13 @@ Public Class minigame
             answer = Math.Round(number1 / number2)
         End If
 
-        ' Val reads empty or non-numeric text as 0.
-        If Val(TextBox1.Text) = answer Then
+        ' Val reads empty or non-numeric text as 0, so only a number in the box is an answer.
+        If IsNumeric(TextBox1.Text) And Val(TextBox1.Text) = answer Then
             number1 = Int(Rnd() * 9) + 1
             number2 = Int(Rnd() * 9) + 1
             pmmd = Int(Rnd() * 4) + 1
             count = count + 1
+            TextBox1.Text = ""
         End If
 
         ' Timer1 stops here so the key is handed over only once.
