@@ -237,7 +237,7 @@ Public Class level2
 
     End Sub
 
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form2_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.D Then
             ' Timer1 moves the player by dx and dy on every tick, 5 pixels at a time.
@@ -284,7 +284,7 @@ Public Class level2
         End If
     End Sub
 
-    Private Sub Form1_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub Form2_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
 
         ' Releasing either A or D stops horizontal motion, even while the other key is still held.
         If e.KeyCode = Keys.D Or e.KeyCode = Keys.A Then

@@ -263,7 +263,7 @@ Public Class level3
     ''' Each key sets a speed of 5 pixels per tick on one axis and clears the other. With reversed
     ''' controls on, the sign flips.
     ''' </summary>
-    Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form3_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If (e.KeyCode = Keys.D) Then
             dx = 5
             dy = 0
@@ -306,7 +306,7 @@ Public Class level3
     ''' Releasing A or D stops horizontal motion even if the other key of the pair is still held. W
     ''' and S do the same vertically.
     ''' </summary>
-    Private Sub Form1_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+    Private Sub Form3_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         If (e.KeyCode = Keys.D) Or (e.KeyCode = Keys.A) Then
             dx = 0
 
